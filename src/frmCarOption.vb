@@ -29,10 +29,10 @@ Public Class frmCarOption
 
         For Each fiFile As FileInfo In (New DirectoryInfo(strDirectory).GetFiles())
 
-            ' Destination is the file's path with the variant folder cut off, put under the car
-            ' folder: C:\car\Engine_variants\V8\engine.ini becomes C:\car\engine.ini. Only
+            ' Destination is the car folder plus the file's own name:
+            ' C:\car\Engine_variants\V8\engine.ini becomes C:\car\engine.ini. Only
             ' top-level files are copied, not subfolders.
-            Dim strDest As String = strCarLoc & fiFile.FullName.Replace(strEngineAry(cboEngine.SelectedIndex), "")
+            Dim strDest As String = strCarLoc & "\" & fiFile.Name
 
             ' Files whose names contain "preview" or "variant" in any case are skipped, so
             ' preview.jpg and variant.ini stay in the variant folder.
@@ -51,7 +51,7 @@ Public Class frmCarOption
 
         For Each fiFile As FileInfo In (New DirectoryInfo(strDirectory).GetFiles())
 
-            Dim strDest As String = strCarLoc & fiFile.FullName.Replace(strPaintAry(cboPaint.SelectedIndex), "")
+            Dim strDest As String = strCarLoc & "\" & fiFile.Name
 
             If strDest.Replace(strCarLoc, "").ToLower.Contains("preview") Then
             ElseIf strDest.Replace(strCarLoc, "").ToLower.Contains("variant") Then
@@ -68,7 +68,7 @@ Public Class frmCarOption
 
         For Each fiFile As FileInfo In (New DirectoryInfo(strDirectory).GetFiles())
 
-            Dim strDest As String = strCarLoc & fiFile.FullName.Replace(strOtherAry(lstOtherOptions.SelectedIndex), "")
+            Dim strDest As String = strCarLoc & "\" & fiFile.Name
 
             If strDest.Replace(strCarLoc, "").ToLower.Contains("preview") Then
             ElseIf strDest.Replace(strCarLoc, "").ToLower.Contains("variant") Then
@@ -197,7 +197,7 @@ Public Class frmCarOption
     Private Sub cboPaint_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboPaint.SelectedIndexChanged
         ' The preview tries preview.jpg, then preview.bmp, then the built-in image. It shows
         ' whichever list changed last.
-        Dim pic As String = strPaintAry(cboPaint.SelectedIndex) & "\preview.jpg"
+        Dim pic As String = Path.GetFullPath(strPaintAry(cboPaint.SelectedIndex) & "\preview.jpg")
         If File.Exists(pic) Then
             picPreview.Image = System.Drawing.Image.FromFile(pic)
         Else
@@ -211,7 +211,7 @@ Public Class frmCarOption
     End Sub
 
     Private Sub cboEngine_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboEngine.SelectedIndexChanged
-        Dim pic As String = strEngineAry(cboEngine.SelectedIndex) & "\preview.jpg"
+        Dim pic As String = Path.GetFullPath(strEngineAry(cboEngine.SelectedIndex) & "\preview.jpg")
         If File.Exists(pic) Then
             picPreview.Image = System.Drawing.Image.FromFile(pic)
         Else
@@ -225,7 +225,7 @@ Public Class frmCarOption
     End Sub
 
     Private Sub lstOtherOptions_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstOtherOptions.SelectedIndexChanged
-        Dim pic As String = strOtherAry(lstOtherOptions.SelectedIndex) & "\preview.jpg"
+        Dim pic As String = Path.GetFullPath(strOtherAry(lstOtherOptions.SelectedIndex) & "\preview.jpg")
         If File.Exists(pic) Then
             picPreview.Image = System.Drawing.Image.FromFile(pic)
         Else

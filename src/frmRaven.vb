@@ -38,8 +38,8 @@ Public Class frmRaven
 
         Try
             'gives car and track their values
-            strcopydestination = strAryCarList(cboCarChoice.SelectedIndex).Replace(strRacerSpot.Replace("racer.exe", "") + "data\cars\", "")
-            strTrackcopydestination = strAryTrkList(cboTrackChoice.SelectedIndex).Replace(strRacerSpot.Replace("racer.exe", "") + "data\tracks\", "")
+            strcopydestination = Path.GetFileName(strAryCarList(cboCarChoice.SelectedIndex))
+            strTrackcopydestination = Path.GetFileName(strAryTrkList(cboTrackChoice.SelectedIndex))
         Catch ex As Exception
             MessageBox.Show("You didn't selected something!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -205,7 +205,7 @@ Public Class frmRaven
 
     Private Sub ViewToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ViewToolStripMenuItem.Click
         Dim strStreamReaderInfo As String
-        Dim strQlogLocation As String = strRacerSpot.Replace("racer.exe", "Qlog.txt")
+        Dim strQlogLocation As String = strRacerSpot.Replace("racer.exe", "qlog.txt")
         Dim oQlogStreamReader As StreamReader = File.OpenText(strQlogLocation)
         strStreamReaderInfo = oQlogStreamReader.ReadLine()
         oQlogStreamReader.Close()
@@ -228,12 +228,12 @@ Public Class frmRaven
     End Sub
 
     Private Sub ClearToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ClearToolStripMenuItem.Click
-        Dim strQlogLocation As String = strRacerSpot.Replace("racer.exe", "Qlog.txt")
+        Dim strQlogLocation As String = strRacerSpot.Replace("racer.exe", "qlog.txt")
         Try
             If Not File.Exists(strQlogLocation) Then
                 MessageBox.Show("Error No file to open found", "Error Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
-                ' CreateText truncates the existing file, so Qlog.txt ends up zero bytes. The two
+                ' CreateText truncates the existing file, so qlog.txt ends up zero bytes. The two
                 ' writes add nothing.
                 Dim oStreamWriter As StreamWriter = File.CreateText(strQlogLocation)
                 oStreamWriter.Write(String.Empty)
@@ -471,7 +471,7 @@ Public Class frmRaven
         'change the images to match the preview images of choice
 
         OptionChecker()
-        Dim strCarImage = (strAryCarList(cboCarChoice.SelectedIndex)) + "\preview.jpg"
+        Dim strCarImage = Path.GetFullPath((strAryCarList(cboCarChoice.SelectedIndex)) + "\preview.jpg")
 
         ' Image.FromFile keeps the file open until the Image is disposed, so the preview file
         ' stays locked while shown.
@@ -490,7 +490,7 @@ Public Class frmRaven
     End Sub
 
     Private Sub cboTrackChoice_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboTrackChoice.SelectedIndexChanged
-        Dim strTrackImage = (strAryTrkList(cboTrackChoice.SelectedIndex)) + "\preview.jpg"
+        Dim strTrackImage = Path.GetFullPath((strAryTrkList(cboTrackChoice.SelectedIndex)) + "\preview.jpg")
 
         If File.Exists(strTrackImage) Then
             picTrack.Image = Image.FromFile(strTrackImage)

@@ -17,6 +17,15 @@ Module Sim
         File.WriteAllLines(strPath, astrLines)
     End Sub
 
+    ''' <summary>Saves a blank picture intWidth wide under strRoot, as BMP or JPEG by its name.</summary>
+    Sub Picture(strRoot As String, strFile As String, intWidth As Integer)
+        Dim strPath = Path.Combine(strRoot, strFile)
+        Directory.CreateDirectory(Path.GetDirectoryName(strPath))
+        Using bmp As New Bitmap(intWidth, 5)
+            bmp.Save(strPath, If(strFile.EndsWith(".bmp"), Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg))
+        End Using
+    End Sub
+
     ''' <summary>A simulator folder: racer.exe, racer.ini with menu=1, car mini and track carlswood.</summary>
     Function NewRacer() As String
         Dim strRoot = NewFolder()
@@ -24,6 +33,22 @@ Module Sim
         Put(strRoot, "racer.ini", "menu=1", "car=old", "track=old")
         Put(strRoot, "data/cars/mini/car.ini", "car", "{", "  name=Mini", "}")
         Put(strRoot, "data/tracks/carlswood/track.ini", "name=Carlswood", "length=900")
+        Return strRoot
+    End Function
+
+    ''' <summary>A temporary copy of the simulator's stand-in, stubs/racer.</summary>
+    Function CopyStub() As String
+        Dim strFrom = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(strFrom, "stubs"))
+            strFrom = Path.GetDirectoryName(strFrom.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        strFrom = Path.Combine(strFrom, "stubs", "racer")
+        Dim strRoot = NewFolder()
+        For Each strFile In Directory.GetFiles(strFrom, "*", SearchOption.AllDirectories)
+            Dim strTo = strRoot & strFile.Substring(strFrom.Length + 1)
+            Directory.CreateDirectory(Path.GetDirectoryName(strTo))
+            File.Copy(strFile, strTo)
+        Next
         Return strRoot
     End Function
 
@@ -38,7 +63,7 @@ Module Sim
 
     ''' <summary>
     ''' Runs act. Each message box it raises is answered with answer and its text kept; any other
-    ''' dialog is handed to onDialog, then closed. Returns the boxes' texts.
+    ''' dialog is handed to onDialog, then closed. Returns the boxes' texts and onDialog's errors.
     ''' </summary>
     Function Dialogs(act As Action, Optional answer As DialogResult = DialogResult.OK,
                      Optional onDialog As Action(Of Form) = Nothing) As List(Of String)
@@ -54,8 +79,16 @@ Module Sim
                         texts.Add(CStr(frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)))
                         frm.DialogResult = answer
                     Else
-                        If onDialog IsNot Nothing Then onDialog(frm)
-                        If frm.Visible Then frm.Close()
+                        ' Posted, so that the timer goes on answering the boxes onDialog raises.
+                        frm.BeginInvoke(
+                            Sub()
+                                Try
+                                    If onDialog IsNot Nothing Then onDialog(frm)
+                                Catch ex As Exception
+                                    texts.Add(ex.ToString())
+                                End Try
+                                If frm.Visible Then frm.Close()
+                            End Sub)
                     End If
                 Next
             End Sub

@@ -1,0 +1,47 @@
+''' <summary>Previews, Options and Car Options for the chosen car and track.</summary>
+Public Class OptionsTests
+
+    <Fact>
+    Public Sub PreviewsShowTheChosenCarsAndTracksPicture()
+        Dim strRoot = NewRacer()
+        Picture(strRoot, "data/cars/mini/preview.jpg", 7)
+        Picture(strRoot, "data/tracks/carlswood/preview.jpg", 9)
+        Put(strRoot, "data/tracks/oval/track.ini", "name=Oval", "length=400")
+        Picture(strRoot, "data/tracks/oval/preview.bmp", 11)
+        Dim frm = Start(strRoot)
+        frm.cboCarChoice.SelectedItem = "Mini"
+        Assert.Equal(7, frm.picCar.Image.Width)
+        frm.cboTrackChoice.SelectedItem = "Carlswood"
+        Assert.Equal(9, frm.picTrack.Image.Width)
+        frm.cboTrackChoice.SelectedItem = "Oval"
+        Assert.Equal(11, frm.picTrack.Image.Width)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CarOptionsOkCopiesTheChosenVariantsFilesButNotPreviewsOrVariantFiles()
+        Dim strRoot = NewRacer()
+        Dim strCar = strRoot & "data/cars/mini/"
+        Put(strCar, "Engine_variants/v8/variant.ini", "variant", "{", "  name=V8", "}")
+        Put(strCar, "Engine_variants/v8/engine.ini", "power=300")
+        Picture(strCar, "Engine_variants/v8/preview.jpg", 13)
+        Put(strCar, "raven_variants/red/variant.ini", "variant", "{", "  name=Red", "}")
+        Put(strCar, "raven_variants/red/paint.ini", "color=red")
+        Dim frm = Start(strRoot)
+        frm.cboCarChoice.SelectedItem = "Mini"
+        Assert.True(frm.btnOptions.Enabled)
+        Dim intPreview As Integer
+        Dim texts = Dialogs(Sub() frm.btnOptions.PerformClick(), onDialog:=
+            Sub(dlg)
+                Dim opt = DirectCast(dlg, frmCarOption)
+                opt.cboEngine.SelectedItem = "V8"
+                intPreview = opt.picPreview.Image.Width
+                opt.cboPaint.SelectedItem = "Red"
+                opt.btnOk.PerformClick()
+            End Sub)
+        Assert.Equal({"Changes made successfully."}, texts)
+        Assert.Equal(13, intPreview)
+        Assert.Equal({"car.ini", "engine.ini", "paint.ini"}, Directory.GetFiles(strCar).Select(AddressOf Path.GetFileName).OrderBy(Function(s) s))
+        frm.Close()
+    End Sub
+End Class
