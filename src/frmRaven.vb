@@ -42,14 +42,13 @@ Public Class frmRaven
             strTrackcopydestination = Path.GetFileName(strAryTrkList(cboTrackChoice.SelectedIndex))
         Catch ex As Exception
             MessageBox.Show("You didn't selected something!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
         Try
 
             ' The upper bound is read once. Setting i to 3000 ends the loop after the pass where
-            ' both keys were rewritten, for files under 3000 lines. If either key is missing, the
-            ' scan reaches index Length and throws, and the write below is skipped. So racer.ini
-            ' is saved only when both car= and track= were found.
-            For i As Integer = 0 To strRacerIniContents.Length
+            ' both keys were rewritten, for files under 3000 lines.
+            For i As Integer = 0 To strRacerIniContents.Length - 1
                 If strRacerIniContents(i).Contains("car=") Then
                     ' The whole line is replaced by a two-space indent plus the name, so anything
                     ' else on that line is dropped.
@@ -177,7 +176,7 @@ Public Class frmRaven
         Dim blnV_ON_line As Boolean = False
         Try
 
-            For i As Integer = 0 To strRacerIniLines.Length
+            For i As Integer = 0 To strRacerIniLines.Length - 1
                 If strRacerIniLines(i).Contains("menu=") Then
                     ' Any 1 on the menu= line counts as on, and 1 is tested before 0. A menu= line
                     ' with neither digit leaves the box as designed and the scan continues.
@@ -293,9 +292,9 @@ Public Class frmRaven
             ElseIf Directory.Exists(strCarPath.Replace("raven_variants", "Engine_variants")) = True Then
                 btnOptions.Enabled = True
                 Return True 'Engine_variants found
-            ElseIf Directory.Exists(strCarPath.Replace("raven_variants", "Other_variants")) = True Then
+            ElseIf Directory.Exists(strCarPath.Replace("raven_variants", "Other_variants")) OrElse Directory.Exists(strCarPath.Replace("raven_variants", "Misc_variants")) Then
                 btnOptions.Enabled = True
-                Return True 'Other_variants found
+                Return True 'Other_variants or Misc_variants found
             Else
                 btnOptions.Enabled = False
 
@@ -311,8 +310,8 @@ Public Class frmRaven
         If OptionChecker() = True Then
             If strOptionPrg.Contains(".jar") Then
                 Dim process As New ProcessStartInfo
-                process.FileName = strOptionPrg
-                process.Arguments = "java -jar ""strOptionPrg"""
+                process.FileName = "java"
+                process.Arguments = "-jar """ & strOptionPrg & """"
                 process.WindowStyle = ProcessWindowStyle.Normal
                 Diagnostics.Process.Start(process)
             ElseIf strOptionPrg.Contains(".bat") Then
@@ -383,19 +382,19 @@ Public Class frmRaven
         If File.Exists(strCarInfo) = True Then
             Dim strCarinfoReader As StreamReader = File.OpenText(strCarInfo)
             ' car.ini must have a line containing { followed later by a name= line. If the file
-            ' ends first, ReadLine returns Nothing and Contains throws.
-            While strCarinfoReader.ReadLine().Contains("{") = False
+            ' ends first, the car lists as Name Not Found.
+            While strCarinfoReader.Peek <> -1 AndAlso strCarinfoReader.ReadLine().Contains("{") = False
                 'just skips past text header 
             End While
             Dim strInfo As String
-            strInfo = strCarinfoReader.ReadLine
+            strInfo = If(strCarinfoReader.ReadLine, "")
             ' Only the line right after { is tested case-sensitively. The search below matches
             ' name= in any case.
             If strInfo.Contains("name=") Then
                 strInfo = strInfo.Trim.Replace("name=", "")
                 cboCarChoice.Items.Add(strInfo)
             Else
-                While strInfo.ToLower.Contains("name=") = False
+                While strInfo.ToLower.Contains("name=") = False AndAlso strCarinfoReader.Peek <> -1
                     'the most common sting found in the car.ini. Some don't have proper spaceing around the "=" however
                     strInfo = strCarinfoReader.ReadLine()
                 End While
@@ -435,7 +434,7 @@ Public Class frmRaven
             Dim strTrackinfoReader As StreamReader = File.OpenText(strTrackInfo)
             Dim strInfo As String
             strInfo = strTrackinfoReader.ReadLine
-            While strTrackinfoReader.Peek <> -1
+            While strInfo IsNot Nothing
                 If strInfo.ToLower.Contains("name=") Then
                     cboTrackChoice.Items.Add(strInfo.Trim.Replace("name=", ""))
                     Return True
@@ -524,7 +523,7 @@ Public Class frmRaven
         Dim strTestText() As String = System.IO.File.ReadAllLines(strValue)
         Dim blnV_ON_line As Boolean = False
         Try
-            For i As Integer = 0 To strTestText.Length
+            For i As Integer = 0 To strTestText.Length - 1
                 If strTestText(i).Contains("menu=") Then
                     If strTestText(i).Contains("menu=1") Then
                         ' Replace swaps every 1 on the line, not just the value, e.g. "menu=1 ;1"

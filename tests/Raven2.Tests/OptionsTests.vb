@@ -44,4 +44,19 @@ Public Class OptionsTests
         Assert.Equal({"car.ini", "engine.ini", "paint.ini"}, Directory.GetFiles(strCar).Select(AddressOf Path.GetFileName).OrderBy(Function(s) s))
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub CarWithOnlyMiscVariantsHasOptionsListedByName()
+        Dim strRoot = NewRacer()
+        Put(strRoot, "data/cars/mini/Misc_variants/wing/variant.ini", "variant", "{", "  name=Wing", "}")
+        Dim frm = Start(strRoot)
+        frm.cboCarChoice.SelectedItem = "Mini"
+        Assert.True(frm.btnOptions.Enabled)
+        Dim astrOther As String() = Nothing
+        Dim texts = Dialogs(Sub() frm.btnOptions.PerformClick(), onDialog:=
+            Sub(dlg) astrOther = DirectCast(dlg, frmCarOption).lstOtherOptions.Items.Cast(Of String).ToArray())
+        Assert.Empty(texts)
+        Assert.Equal({"Wing"}, astrOther)
+        frm.Close()
+    End Sub
 End Class

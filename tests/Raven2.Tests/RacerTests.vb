@@ -21,4 +21,27 @@ Public Class RacerTests
         Assert.Contains("loading track oval", File.ReadAllText(strLog))
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub StartRacerWithNothingChosenSaysSoAndLeavesRacerIni()
+        Dim strRoot = CopyStub()
+        Dim astrIni = File.ReadAllLines(strRoot & "racer.ini")
+        Dim frm = Start(strRoot)
+        Assert.Equal({"You didn't selected something!"}, Dialogs(Sub() frm.btnStrtRcr.PerformClick()))
+        Assert.Equal(astrIni, File.ReadAllLines(strRoot & "racer.ini"))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ShowMenuFlipsTheMenuLine()
+        Dim strRoot = NewRacer()
+        Dim frm = Start(strRoot)
+        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.Empty(Dialogs(Sub() click.Invoke(frm.chkMenuDisplay, {EventArgs.Empty})))
+        Assert.Equal("menu=0", File.ReadAllLines(strRoot & "racer.ini")(0))
+        Assert.False(frm.chkMenuDisplay.Checked)
+        click.Invoke(frm.chkMenuDisplay, {EventArgs.Empty})
+        Assert.Equal("menu=1", File.ReadAllLines(strRoot & "racer.ini")(0))
+        frm.Close()
+    End Sub
 End Class
