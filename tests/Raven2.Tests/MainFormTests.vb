@@ -29,4 +29,50 @@ Public Class MainFormTests
         Assert.False(frm.chkMenuDisplay.Checked)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub SaveSettingsAndExitWriteThePath()
+        Dim strRoot = NewRacer()
+        Dim frm = Start(strRoot)
+        File.Delete("RavenSettings.dat")
+        frm.SaveSettingsToolStripMenuItem.PerformClick()
+        Assert.Equal(strRoot & "racer.exe", File.ReadAllText("RavenSettings.dat"))
+        File.Delete("RavenSettings.dat")
+        Assert.Equal({"Are you sure you want to exit?"}, Dialogs(Sub() frm.ExitToolStripMenuItem.PerformClick(), DialogResult.No))
+        Assert.False(frm.IsDisposed Or File.Exists("RavenSettings.dat"))
+        Dialogs(Sub() frm.ExitToolStripMenuItem.PerformClick(), DialogResult.Yes)
+        Assert.True(frm.IsDisposed)
+        Assert.Equal(strRoot & "racer.exe", File.ReadAllText("RavenSettings.dat"))
+    End Sub
+
+    <Fact>
+    Public Sub ReloadListsACarAddedAfterTheStartAndResetsThePreviews()
+        Dim strRoot = NewRacer()
+        Picture(strRoot, "data/cars/mini/preview.jpg", 7)
+        Dim frm = Start(strRoot)
+        frm.cboCarChoice.SelectedItem = "Mini"
+        Put(strRoot, "data/cars/beetle/car.ini", "car", "{", "  name=Beetle", "}")
+        frm.ReloadCarsTracksToolStripMenuItem.PerformClick()
+        Assert.Contains("Beetle", frm.cboCarChoice.Items.Cast(Of String))
+        Assert.Equal(Raven_2.My.Resources.raven_no_preview.Size, frm.picCar.Image.Size)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HelpTopicsFillTheListAndAboutShowsItsBox()
+        Dim frm = Start(NewRacer())
+        Dim astrTopics As New List(Of String)
+        Assert.Empty(Dialogs(Sub() frm.HelpMenuItem.PerformClick(), onDialog:=
+            Sub(dlg)
+                Dim help = DirectCast(dlg, frmHelp)
+                For Each btn In {help.btnOptionsHelp, help.btnListHelp, help.btnQlogHelp, help.btnDevLog}
+                    btn.PerformClick()
+                    astrTopics.Add(help.lstbxHelp.Items.Count & " " & CStr(help.lstbxHelp.Items(0)).Substring(0, 12))
+                Next
+                help.btnExitHelp.PerformClick()
+            End Sub))
+        Assert.Equal({"21 How to Add V", "8 I can't find", "13 Quick guide ", "18 Raven 2.0 De"}, astrTopics)
+        Assert.Contains("version 1.01", Dialogs(Sub() frm.AboutMenuItem.PerformClick()).Single())
+        frm.Close()
+    End Sub
 End Class

@@ -59,4 +59,36 @@ Public Class OptionsTests
         Assert.Equal({"Wing"}, astrOther)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub OptionsRunsTheCarsOptionProgram()
+        Dim strRoot = NewRacer()
+        Dim strCar = strRoot & "data/cars/mini/"
+        Put(strCar, "options.bat", "#!/bin/sh", "echo ran > '" & strCar & "ran.txt'")
+        Process.Start("chmod", "+x " & strCar & "options.bat").WaitForExit()
+        Dim frm = Start(strRoot)
+        frm.cboCarChoice.SelectedItem = "Mini"
+        Assert.Empty(Dialogs(Sub() frm.btnOptions.PerformClick()))
+        Assert.Contains("ran", WaitFor(strCar & "ran.txt", "ran"))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CarOptionsCancelOrOkWithNothingChosenCopiesNothing()
+        Dim strRoot = NewRacer()
+        Dim strCar = strRoot & "data/cars/mini/"
+        Put(strCar, "Engine_variants/v8/variant.ini", "variant", "{", "  name=V8", "}")
+        Put(strCar, "Engine_variants/v8/engine.ini", "power=300")
+        Dim frm = Start(strRoot)
+        frm.cboCarChoice.SelectedItem = "Mini"
+        Dim texts = Dialogs(Sub() frm.btnOptions.PerformClick(), onDialog:=
+            Sub(dlg)
+                DirectCast(dlg, frmCarOption).cboEngine.SelectedItem = "V8"
+                DirectCast(dlg, frmCarOption).btnCancel.PerformClick()
+            End Sub)
+        texts.AddRange(Dialogs(Sub() frm.btnOptions.PerformClick(), onDialog:=Sub(dlg) DirectCast(dlg, frmCarOption).btnOk.PerformClick()))
+        Assert.Equal({"Changes made successfully."}, texts)
+        Assert.Equal({"car.ini"}, Directory.GetFiles(strCar).Select(AddressOf Path.GetFileName))
+        frm.Close()
+    End Sub
 End Class

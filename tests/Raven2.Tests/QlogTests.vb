@@ -2,7 +2,7 @@
 Public Class QlogTests
 
     <Fact>
-    Public Sub ViewSaysTheLogIsEmptyOrListsItsLinesByTag()
+    Public Sub ViewSaysTheLogIsEmptyOrListsItsLinesByTagAndOpenSaysWhenItIsGone()
         Dim strRoot = NewRacer()
         Put(strRoot, "qlog.txt")
         Dim frm = Start(strRoot)
@@ -16,8 +16,10 @@ Public Class QlogTests
                     item.PerformClick()
                     lists.Add(log.lstQlog.Items.Cast(Of String).ToArray())
                 Next
+                File.Delete(strRoot & "qlog.txt")
+                log.OpenToolStripMenuItem.PerformClick()
             End Sub)
-        Assert.Empty(texts)
+        Assert.Equal({"Error No Qlog found"}, texts)
         Assert.Equal({"(INFO ) start", "(INFO ) loading car mini"}, lists(0))
         Assert.Equal({"(WARN ) no sound"}, lists(1))
         Assert.Equal({"(FATAL) no track"}, lists(2))

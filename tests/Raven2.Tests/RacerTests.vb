@@ -12,13 +12,9 @@ Public Class RacerTests
         Assert.Empty(Dialogs(Sub() frm.btnStrtRcr.PerformClick()))
         Dim astrIni = File.ReadAllLines(strRoot & "racer.ini")
         Assert.Equal({"menu=1", "  car=beetle", "  track=oval"}, astrIni)
-        Dim strLog = strRoot & "qlog.txt"
-        For i = 1 To 100
-            If File.Exists(strLog) AndAlso File.ReadAllText(strLog).Contains("loading track") Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.Contains("loading car beetle", File.ReadAllText(strLog))
-        Assert.Contains("loading track oval", File.ReadAllText(strLog))
+        Dim strLog = WaitFor(strRoot & "qlog.txt", "loading track")
+        Assert.Contains("loading car beetle", strLog)
+        Assert.Contains("loading track oval", strLog)
         frm.Close()
     End Sub
 

@@ -52,6 +52,15 @@ Module Sim
         Return strRoot
     End Function
 
+    ''' <summary>The text of a file that a started program writes, once it holds strText (ten seconds at most).</summary>
+    Function WaitFor(strPath As String, strText As String) As String
+        For i = 1 To 100
+            If File.Exists(strPath) AndAlso File.ReadAllText(strPath).Contains(strText) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return If(File.Exists(strPath), File.ReadAllText(strPath), "")
+    End Function
+
     ''' <summary>Starts frmRaven in a fresh current folder whose RavenSettings.dat names strRoot's racer.exe.</summary>
     Function Start(strRoot As String) As frmRaven
         Environment.CurrentDirectory = NewFolder()
