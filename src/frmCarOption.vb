@@ -92,16 +92,14 @@ Public Class frmCarOption
         For Each strDir As String In strPaintAry
 
             Dim strVariantFile As String = strDir & "\variant.ini"
-            Dim varcount As Integer
 
             If File.Exists(strVariantFile) Then
                 Dim reader As StreamReader = File.OpenText(strVariantFile)
-                varcount = 0
                 While reader.Peek <> -1
-                    ' Each line fills one of five slots, so variant.ini may have at most five
-                    ' lines; the third line, minus "name=", is the label.
-                    strTestString(varcount) = reader.ReadLine.Trim.Replace("name=", "")
-                    varcount += 1
+                    ' The line that holds name=, minus "name=", is the label, with or without
+                    ' the brackets around it.
+                    Dim strLine As String = reader.ReadLine.Trim
+                    If strLine.Contains("name=") Then strTestString(2) = strLine.Replace("name=", "")
                 End While
                 reader.Close()
             Else
@@ -121,20 +119,18 @@ Public Class frmCarOption
     Private Function ReadOptionFile(strFilePath As String) As String
 
         Dim strVarName As String() = New String(4) {}
-        Dim varcount As Integer
         Dim strVariantFile As String = strFilePath & "\variant.ini"
 
         If File.Exists(strVariantFile) Then
             Dim reader As StreamReader = File.OpenText(strVariantFile)
-            varcount = 0
             While reader.Peek <> -1
-                strVarName(varcount) = reader.ReadLine.Trim.Replace("name=", "")
-                varcount += 1
+                Dim strLine As String = reader.ReadLine.Trim
+                If strLine.Contains("name=") Then strVarName(2) = strLine.Replace("name=", "")
             End While
             reader.Close()
         End If
 
-        ' Returns Nothing when variant.ini is missing or has fewer than three lines.
+        ' Returns Nothing when variant.ini is missing or has no name= line.
         Return strVarName(2)
 
     End Function

@@ -46,6 +46,34 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub CarOptionsListsVariantFilesWithoutBracketsByName()
+        Dim strRoot = NewRacer()
+        Dim strCar = strRoot & "data/cars/mini/"
+        Put(strCar, "paint_variants/white/variant.ini", "variant", "name=White")
+        Put(strCar, "paint_variants/white/paint.ini", "color=white")
+        Put(strCar, "paint_variants/plain/paint.ini", "color=grey")
+        Put(strCar, "Other_variants/wing/variant.ini", "variant", "  name=Wing")
+        Put(strCar, "Other_variants/wing/wing.ini", "size=2")
+        Dim frm = Start(strRoot)
+        frm.cboCarChoice.SelectedItem = "Mini"
+        Dim astrPaint As String() = Nothing
+        Dim texts = Dialogs(Sub() frm.btnOptions.PerformClick(), onDialog:=
+            Sub(dlg)
+                Dim opt = DirectCast(dlg, frmCarOption)
+                astrPaint = opt.cboPaint.Items.Cast(Of String).OrderBy(Function(s) s).ToArray()
+                opt.cboPaint.SelectedItem = "White"
+                opt.lstOtherOptions.SelectedItem = "Wing"
+                opt.btnOk.PerformClick()
+            End Sub)
+        Assert.Equal({"Changes made successfully."}, texts)
+        Assert.Equal("White", astrPaint(1))
+        Assert.Contains("plain", astrPaint(0))
+        Assert.Equal({"car.ini", "paint.ini", "wing.ini"}, Directory.GetFiles(strCar).Select(AddressOf Path.GetFileName).OrderBy(Function(s) s))
+        Assert.Equal("color=white", File.ReadAllText(strCar & "paint.ini").Trim)
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub CarWithOnlyMiscVariantsHasOptionsListedByName()
         Dim strRoot = NewRacer()
         Put(strRoot, "data/cars/mini/Misc_variants/wing/variant.ini", "variant", "{", "  name=Wing", "}")
