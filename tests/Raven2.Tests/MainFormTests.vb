@@ -8,8 +8,8 @@ Public Class MainFormTests
         Put(strRoot, "data/tracks/oval/track.ini", "; header", "name=Oval", "length=400")
         Dim frm As frmRaven = Nothing
         Assert.Empty(Dialogs(Sub() frm = Start(strRoot)))
-        Assert.Equal({"Beetle", "Mini"}, frm.cboCarChoice.Items.Cast(Of String).OrderBy(Function(s) s))
-        Assert.Equal({"Carlswood", "Oval"}, frm.cboTrackChoice.Items.Cast(Of String).OrderBy(Function(s) s))
+        Assert.Equal({"Beetle", "Mini"}, frm.cboCarChoice.Items.Cast(Of String))
+        Assert.Equal({"Carlswood", "Oval"}, frm.cboTrackChoice.Items.Cast(Of String))
         Assert.True(frm.chkMenuDisplay.Checked)
         Assert.Equal(Raven_2.My.Resources.raven_no_preview.Size, frm.picCar.Image.Size)
         frm.Close()
