@@ -76,7 +76,7 @@ Public Class frmRaven
 
     Private Sub ViewLocationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ViewLocationToolStripMenuItem.Click
         '//Simple program opens racer's location
-        Dim strFolderTest As String = Me.strRacerSpot.Replace("\racer.exe", "")
+        Dim strFolderTest As String = Path.GetDirectoryName(Me.strRacerSpot)
         Try
             ' Process.Start on a folder path opens it in Explorer through the shell.
             Process.Start(strFolderTest)

@@ -46,6 +46,14 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub ViewLocationHandsTheFolderToTheShellAndStartsNothing()
+        Dim frm = Start(CopyStub())
+        Assert.Equal({"No Racer Location Found!"}, Dialogs(Sub() frm.ViewLocationToolStripMenuItem.PerformClick()))
+        Assert.False(File.Exists("qlog.txt"))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub ReloadListsACarAddedAfterTheStartAndResetsThePreviews()
         Dim strRoot = NewRacer()
         Picture(strRoot, "data/cars/mini/preview.jpg", 7)
