@@ -87,7 +87,7 @@ Public Class frmCarOption
 
     Private Sub LoadPaintList()
 
-        Dim strTestString As String() = New String(4) {}
+        Dim strTestString As String = Nothing
 
         For Each strDir As String In strPaintAry
 
@@ -99,18 +99,18 @@ Public Class frmCarOption
                     ' The line that holds name=, minus "name=", is the label, with or without
                     ' the brackets around it.
                     Dim strLine As String = reader.ReadLine.Trim
-                    If strLine.Contains("name=") Then strTestString(2) = strLine.Replace("name=", "")
+                    If strLine.Contains("name=") Then strTestString = strLine.Replace("name=", "")
                 End While
                 reader.Close()
             Else
                 ' Without variant.ini the label is the ini path relative to the car folder, such
                 ' as \raven_variants\Red\variant.ini.
-                strTestString(2) = strVariantFile.Replace(strCarLoc, "")
+                strTestString = strVariantFile.Replace(strCarLoc, "")
             End If
 
             ' One item is added per folder in order, so a combo index is also the index into
             ' strPaintAry.
-            cboPaint.Items.Add(strTestString(2))
+            cboPaint.Items.Add(strTestString)
 
         Next
 
@@ -118,20 +118,20 @@ Public Class frmCarOption
 
     Private Function ReadOptionFile(strFilePath As String) As String
 
-        Dim strVarName As String() = New String(4) {}
+        Dim strVarName As String = Nothing
         Dim strVariantFile As String = strFilePath & "\variant.ini"
 
         If File.Exists(strVariantFile) Then
             Dim reader As StreamReader = File.OpenText(strVariantFile)
             While reader.Peek <> -1
                 Dim strLine As String = reader.ReadLine.Trim
-                If strLine.Contains("name=") Then strVarName(2) = strLine.Replace("name=", "")
+                If strLine.Contains("name=") Then strVarName = strLine.Replace("name=", "")
             End While
             reader.Close()
         End If
 
         ' Returns Nothing when variant.ini is missing or has no name= line.
-        Return strVarName(2)
+        Return strVarName
 
     End Function
 
