@@ -140,6 +140,7 @@ Public Class frmRaven
                 SaveSettingsToolStripMenuItem.PerformClick()
             Else
                 Me.Close()
+                Exit Sub
             End If
             'the settings file is found
         Else

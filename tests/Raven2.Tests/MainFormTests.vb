@@ -31,6 +31,21 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub FirstRunCancelClosesWithoutSavingSettings()
+        Environment.CurrentDirectory = NewFolder()
+        Dim frm As New frmRaven
+        Dim errors As New List(Of Exception)
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
+        ' Mono hands an exception thrown in Load to this event, where Windows would end the program.
+        AddHandler Application.ThreadException, onError
+        Assert.Equal({"First Run, or missing File. Please select your Racer location"}, Dialogs(Sub() frm.Show(), DialogResult.Cancel))
+        RemoveHandler Application.ThreadException, onError
+        Assert.Empty(errors)
+        Assert.True(frm.IsDisposed)
+        Assert.False(File.Exists("RavenSettings.dat"))
+    End Sub
+
+    <Fact>
     Public Sub SaveSettingsAndExitWriteThePath()
         Dim strRoot = NewRacer()
         Dim frm = Start(strRoot)
