@@ -206,10 +206,10 @@ Public Class frmRaven
     Private Sub ViewToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ViewToolStripMenuItem.Click
         Dim strStreamReaderInfo As String
         Dim strQlogLocation As String = strRacerSpot.Replace("racer.exe", "qlog.txt")
-        Dim oQlogStreamReader As StreamReader = File.OpenText(strQlogLocation)
-        strStreamReaderInfo = oQlogStreamReader.ReadLine()
-        oQlogStreamReader.Close()
         Try
+            Dim oQlogStreamReader As StreamReader = File.OpenText(strQlogLocation)
+            strStreamReaderInfo = oQlogStreamReader.ReadLine()
+            oQlogStreamReader.Close()
             ' ReadLine returns Nothing for an empty file, and = treats that as equal to
             ' String.Empty. So an empty file and a blank first line both land here, since only the
             ' first line is checked.

@@ -2,10 +2,11 @@
 Public Class QlogTests
 
     <Fact>
-    Public Sub ViewSaysTheLogIsEmptyOrListsItsLinesByTagAndOpenSaysWhenItIsGone()
+    Public Sub ViewSaysTheLogIsMissingOrEmptyOrListsItsLinesByTagAndOpenSaysWhenItIsGone()
         Dim strRoot = NewRacer()
-        Put(strRoot, "qlog.txt")
         Dim frm = Start(strRoot)
+        Assert.Contains("qlog.txt", Assert.Single(Dialogs(Sub() frm.ViewToolStripMenuItem.PerformClick())))
+        Put(strRoot, "qlog.txt")
         Assert.Equal({"You know you're trying to view an empty Qlog right?"}, Dialogs(Sub() frm.ViewToolStripMenuItem.PerformClick()))
         Put(strRoot, "qlog.txt", "(INFO ) start", "(WARN ) no sound", "(FATAL) no track", "(INFO ) loading car mini")
         Dim lists As New List(Of String())
