@@ -92,6 +92,9 @@ Public Class frmCarOption
         For Each strDir As String In strPaintAry
 
             Dim strVariantFile As String = strDir & "\variant.ini"
+            ' Without variant.ini, or without a name= line in it, the label is the ini path
+            ' relative to the car folder, such as \raven_variants\Red\variant.ini.
+            strTestString = strVariantFile.Replace(strCarLoc, "")
 
             If File.Exists(strVariantFile) Then
                 Dim reader As StreamReader = File.OpenText(strVariantFile)
@@ -102,10 +105,6 @@ Public Class frmCarOption
                     If strLine.Contains("name=") Then strTestString = strLine.Replace("name=", "")
                 End While
                 reader.Close()
-            Else
-                ' Without variant.ini the label is the ini path relative to the car folder, such
-                ' as \raven_variants\Red\variant.ini.
-                strTestString = strVariantFile.Replace(strCarLoc, "")
             End If
 
             ' One item is added per folder in order, so a combo index is also the index into
@@ -118,8 +117,8 @@ Public Class frmCarOption
 
     Private Function ReadOptionFile(strFilePath As String) As String
 
-        Dim strVarName As String = Nothing
         Dim strVariantFile As String = strFilePath & "\variant.ini"
+        Dim strVarName As String = strVariantFile.Replace(strCarLoc, "")
 
         If File.Exists(strVariantFile) Then
             Dim reader As StreamReader = File.OpenText(strVariantFile)
@@ -130,7 +129,7 @@ Public Class frmCarOption
             reader.Close()
         End If
 
-        ' Returns Nothing when variant.ini is missing or has no name= line.
+        ' Without variant.ini or a name= line, the label is the ini path, as for the paints.
         Return strVarName
 
     End Function

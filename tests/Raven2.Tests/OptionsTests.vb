@@ -52,22 +52,29 @@ Public Class OptionsTests
         Put(strCar, "paint_variants/white/variant.ini", "variant", "name=White")
         Put(strCar, "paint_variants/white/paint.ini", "color=white")
         Put(strCar, "paint_variants/plain/paint.ini", "color=grey")
+        Put(strCar, "paint_variants/blank/variant.ini", "variant")
         Put(strCar, "Other_variants/wing/variant.ini", "variant", "  name=Wing")
         Put(strCar, "Other_variants/wing/wing.ini", "size=2")
+        Put(strCar, "Other_variants/flap/flap.ini", "size=1")
         Dim frm = Start(strRoot)
         frm.cboCarChoice.SelectedItem = "Mini"
-        Dim astrPaint As String() = Nothing
+        Dim astrPaint As String() = Nothing, astrOther As String() = Nothing
         Dim texts = Dialogs(Sub() frm.btnOptions.PerformClick(), onDialog:=
             Sub(dlg)
                 Dim opt = DirectCast(dlg, frmCarOption)
                 astrPaint = opt.cboPaint.Items.Cast(Of String).OrderBy(Function(s) s).ToArray()
+                astrOther = opt.lstOtherOptions.Items.Cast(Of String).OrderBy(Function(s) s).ToArray()
                 opt.cboPaint.SelectedItem = "White"
                 opt.lstOtherOptions.SelectedItem = "Wing"
                 opt.btnOk.PerformClick()
             End Sub)
         Assert.Equal({"Changes made successfully."}, texts)
-        Assert.Equal("White", astrPaint(1))
-        Assert.Contains("plain", astrPaint(0))
+        ' A folder without variant.ini, or without a name= line in it, lists by its path.
+        Assert.Contains("blank", astrPaint(0))
+        Assert.Contains("plain", astrPaint(1))
+        Assert.Equal("White", astrPaint(2))
+        Assert.Contains("flap", astrOther(0))
+        Assert.Equal("Wing", astrOther(1))
         Assert.Equal({"car.ini", "paint.ini", "wing.ini"}, Directory.GetFiles(strCar).Select(AddressOf Path.GetFileName).OrderBy(Function(s) s))
         Assert.Equal("color=white", File.ReadAllText(strCar & "paint.ini").Trim)
         frm.Close()
