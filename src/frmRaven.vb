@@ -137,6 +137,10 @@ Public Class frmRaven
                 ' PerformClick runs the handler synchronously, so the location is set before the
                 ' save below runs.
                 SetLocationToolStripMenuItem.PerformClick()
+                If strRacerSpot Is Nothing Then 'no racer.exe was chosen
+                    Me.Close()
+                    Exit Sub
+                End If
                 SaveSettingsToolStripMenuItem.PerformClick()
             Else
                 Me.Close()
@@ -151,6 +155,7 @@ Public Class frmRaven
                 ' ReadLine returns Nothing on an empty file. The Trim below then throws, and the
                 ' Catch asks for the location again.
                 Dim str_racerIni As String = oStreamReader.ReadLine()
+                oStreamReader.Close()
                 Dim strString As String
 
                 strString = str_racerIni.Trim
@@ -159,10 +164,13 @@ Public Class frmRaven
                 If Not strString = Nothing Then
                     strRacerSpot = strString.Trim
                 End If
-                oStreamReader.Close()
             Catch ex As Exception
                 MessageBox.Show("Nothing in file, please select your Racer location", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 SetLocationToolStripMenuItem.PerformClick()
+                If strRacerSpot Is Nothing Then
+                    Me.Close()
+                    Exit Sub
+                End If
                 ReloadCarsTracksToolStripMenuItem.PerformClick() 'automatically checks for the car and track, but will only work when setting up the program
             End Try
 

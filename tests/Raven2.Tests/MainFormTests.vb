@@ -31,18 +31,30 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub FirstRunCancelClosesWithoutSavingSettings()
-        Environment.CurrentDirectory = NewFolder()
-        Dim frm As New frmRaven
+    Public Sub FirstRunCancelOrNoRacerExeChosenClosesWithoutSavingSettings()
         Dim errors As New List(Of Exception)
         Dim onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
         ' Mono hands an exception thrown in Load to this event, where Windows would end the program.
         AddHandler Application.ThreadException, onError
-        Assert.Equal({"First Run, or missing File. Please select your Racer location"}, Dialogs(Sub() frm.Show(), DialogResult.Cancel))
-        RemoveHandler Application.ThreadException, onError
-        Assert.Empty(errors)
-        Assert.True(frm.IsDisposed)
-        Assert.False(File.Exists("RavenSettings.dat"))
+        ' The box is answered with answer, and the file dialog after OK is closed with nothing chosen.
+        Dim run = Function(strSettings As String, answer As DialogResult) As List(Of String)
+                      Environment.CurrentDirectory = NewFolder()
+                      If strSettings IsNot Nothing Then File.WriteAllText("RavenSettings.dat", strSettings)
+                      Dim frm As New frmRaven
+                      Dim texts = Dialogs(Sub() frm.Show(), answer)
+                      Assert.True(frm.IsDisposed)
+                      Return texts
+                  End Function
+        Try
+            Assert.Equal({"First Run, or missing File. Please select your Racer location"}, run(Nothing, DialogResult.Cancel))
+            Assert.False(File.Exists("RavenSettings.dat"))
+            Assert.Equal({"First Run, or missing File. Please select your Racer location"}, run(Nothing, DialogResult.OK))
+            Assert.False(File.Exists("RavenSettings.dat"))
+            Assert.Equal({"Nothing in file, please select your Racer location"}, run("", DialogResult.OK))
+            Assert.Empty(errors)
+        Finally
+            RemoveHandler Application.ThreadException, onError
+        End Try
     End Sub
 
     <Fact>
