@@ -9,9 +9,9 @@ Public Class frmRaven
     ''' <remarks>This also starts racer via.exe by the end.</remarks>
     Private Sub btnStrtRcr_Click(sender As System.Object, e As System.EventArgs) Handles btnStrtRcr.Click
         Dim Process As New Process()
-        ' Runs before the process starts so racer.ini already holds the new pair. Its return value
-        ' is always False and is not used.
-        SendCarAndTrackToRacer()
+        ' Runs before the process starts so racer.ini already holds the new pair. It returns False,
+        ' and Racer is not started, when nothing is chosen or racer.ini could not be written.
+        If Not SendCarAndTrackToRacer() Then Exit Sub
         Process.StartInfo.UseShellExecute = False
         Process.StartInfo.FileName = strRacerSpot
         ' Removing "racer.exe" leaves the install folder with its trailing backslash, e.g.
@@ -68,6 +68,7 @@ Public Class frmRaven
             Next
 
             System.IO.File.WriteAllLines(strRacerSpot.Replace(".exe", ".ini"), strRacerIniContents)
+            Return True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -19,12 +19,13 @@ Public Class RacerTests
     End Sub
 
     <Fact>
-    Public Sub StartRacerWithNothingChosenSaysSoAndLeavesRacerIni()
+    Public Sub StartRacerWithNothingChosenSaysSoAndStartsNothing()
         Dim strRoot = CopyStub()
         Dim astrIni = File.ReadAllLines(strRoot & "racer.ini")
         Dim frm = Start(strRoot)
         Assert.Equal({"You didn't selected something!"}, Dialogs(Sub() frm.btnStrtRcr.PerformClick()))
         Assert.Equal(astrIni, File.ReadAllLines(strRoot & "racer.ini"))
+        Assert.Equal("", WaitFor(strRoot & "qlog.txt", "loading"))
         frm.Close()
     End Sub
 
