@@ -375,6 +375,8 @@ Public Class frmRaven
         Dim strCarLocation As String = strRacerSpot.Replace("racer.exe", "data\cars\")
         'Populates the string above. the following line changes the string to an array of folders
         Dim astrCarFolders() As String = Directory.GetDirectories(strCarLocation)
+        cboCarChoice.Items.Clear() 'a reload lists each car once
+        strAryCarList.Clear()
         Array.Sort(astrCarFolders) 'lists the cars in order by folder name
         For Each strFolderName As String In astrCarFolders ' for each folder in array of folders
             strFilePath = strFolderName + "\car.ini"
@@ -428,6 +430,8 @@ Public Class frmRaven
         Dim strTrackInfo As String
         Dim strTrackLocation As String = strRacerSpot.Replace("racer.exe", "data\tracks\")
         Dim astrTrackFolders() As String = Directory.GetDirectories(strTrackLocation)
+        cboTrackChoice.Items.Clear()
+        strAryTrkList.Clear()
         Array.Sort(astrTrackFolders)
         For Each strFolderName As String In astrTrackFolders
             strFilePath = strFolderName + "\track.ini"

@@ -88,7 +88,8 @@ Public Class MainFormTests
         frm.cboCarChoice.SelectedItem = "Mini"
         Put(strRoot, "data/cars/beetle/car.ini", "car", "{", "  name=Beetle", "}")
         frm.ReloadCarsTracksToolStripMenuItem.PerformClick()
-        Assert.Contains("Beetle", frm.cboCarChoice.Items.Cast(Of String))
+        Assert.Equal({"Beetle", "Mini"}, frm.cboCarChoice.Items.Cast(Of String))
+        Assert.Equal({"Carlswood"}, frm.cboTrackChoice.Items.Cast(Of String))
         Assert.Equal(Raven_2.My.Resources.raven_no_preview.Size, frm.picCar.Image.Size)
         frm.Close()
     End Sub
