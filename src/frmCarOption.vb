@@ -192,6 +192,7 @@ Public Class frmCarOption
     Private Sub cboPaint_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboPaint.SelectedIndexChanged
         ' The preview tries preview.jpg, then preview.bmp, then the built-in image. It shows
         ' whichever list changed last.
+        picPreview.Image.Dispose() 'frees the last preview file
         Dim pic As String = Path.GetFullPath(strPaintAry(cboPaint.SelectedIndex) & "\preview.jpg")
         If File.Exists(pic) Then
             picPreview.Image = System.Drawing.Image.FromFile(pic)
@@ -206,6 +207,7 @@ Public Class frmCarOption
     End Sub
 
     Private Sub cboEngine_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboEngine.SelectedIndexChanged
+        picPreview.Image.Dispose()
         Dim pic As String = Path.GetFullPath(strEngineAry(cboEngine.SelectedIndex) & "\preview.jpg")
         If File.Exists(pic) Then
             picPreview.Image = System.Drawing.Image.FromFile(pic)
@@ -220,6 +222,7 @@ Public Class frmCarOption
     End Sub
 
     Private Sub lstOtherOptions_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstOtherOptions.SelectedIndexChanged
+        picPreview.Image.Dispose()
         Dim pic As String = Path.GetFullPath(strOtherAry(lstOtherOptions.SelectedIndex) & "\preview.jpg")
         If File.Exists(pic) Then
             picPreview.Image = System.Drawing.Image.FromFile(pic)

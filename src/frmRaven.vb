@@ -453,6 +453,7 @@ Public Class frmRaven
             While strInfo IsNot Nothing
                 If strInfo.ToLower.Contains("name=") Then
                     cboTrackChoice.Items.Add(strInfo.Trim.Replace("name=", ""))
+                    strTrackinfoReader.Close()
                     Return True
                 End If
                 strInfo = strTrackinfoReader.ReadLine
@@ -486,10 +487,11 @@ Public Class frmRaven
         'change the images to match the preview images of choice
 
         OptionChecker()
+        picCar.Image.Dispose() 'frees the last preview file
         Dim strCarImage = Path.GetFullPath((strAryCarList(cboCarChoice.SelectedIndex)) + "\preview.jpg")
 
         ' Image.FromFile keeps the file open until the Image is disposed, so the preview file
-        ' stays locked while shown.
+        ' stays locked while shown, and is freed above when the choice changes.
         If File.Exists(strCarImage) Then
             picCar.Image = Image.FromFile(strCarImage)
         Else
@@ -505,6 +507,7 @@ Public Class frmRaven
     End Sub
 
     Private Sub cboTrackChoice_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboTrackChoice.SelectedIndexChanged
+        picTrack.Image.Dispose()
         Dim strTrackImage = Path.GetFullPath((strAryTrkList(cboTrackChoice.SelectedIndex)) + "\preview.jpg")
 
         If File.Exists(strTrackImage) Then
