@@ -16,9 +16,9 @@ Public Class frmQlog
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
-        ' Replace is case-sensitive and swaps every occurrence, so C:\Racer\racer.exe becomes
-        ' C:\Racer\qlog.txt, while a path spelled Racer.exe stays unchanged.
-        Dim strQlog As String = strRcrSpot.Replace("racer.exe", "qlog.txt")
+        ' Replace ignores case here, so C:\Racer\racer.exe and C:\Racer\Racer.exe both become
+        ' C:\Racer\qlog.txt.
+        Dim strQlog As String = Replace(strRcrSpot, "racer.exe", "qlog.txt", Compare:=CompareMethod.Text)
 
         If Not File.Exists(strQlog) Then
             MessageBox.Show("Error No Qlog found", "Error Message", _
@@ -40,11 +40,11 @@ Public Class frmQlog
     Private Sub DisplayInfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DisplayInfoToolStripMenuItem.Click
         Try
             lstQlog.Items.Clear()
-            Dim strQlog As String = strRcrSpot.Replace("racer.exe", "qlog.txt")
+            Dim strQlog As String = Replace(strRcrSpot, "racer.exe", "qlog.txt", Compare:=CompareMethod.Text)
 
             ' A missing log just leaves the list empty, with no message as Open gives.
             If File.Exists(strQlog) Then
-                Dim strbadEntries = File.ReadAllLines(strRcrSpot.Replace("racer.exe", "qlog.txt"))
+                Dim strbadEntries = File.ReadAllLines(strQlog)
 
                 For i As Integer = 0 To strbadEntries.Length - 1
                     ' Level tags are padded to five characters, so the space is part of the match,
@@ -62,10 +62,10 @@ Public Class frmQlog
     Private Sub DisplayWarningsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DisplayWarningsToolStripMenuItem.Click
         Try
             lstQlog.Items.Clear()
-            Dim strQlog As String = strRcrSpot.Replace("racer.exe", "qlog.txt")
+            Dim strQlog As String = Replace(strRcrSpot, "racer.exe", "qlog.txt", Compare:=CompareMethod.Text)
 
             If File.Exists(strQlog) Then
-                Dim strbadEntries = File.ReadAllLines(strRcrSpot.Replace("racer.exe", "qlog.txt"))
+                Dim strbadEntries = File.ReadAllLines(strQlog)
 
                 For i As Integer = 0 To strbadEntries.Length - 1
                     If strbadEntries(i).Contains("(WARN )") Then
@@ -81,10 +81,10 @@ Public Class frmQlog
     Private Sub DisplayFatalsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DisplayFatalsToolStripMenuItem.Click
         Try
             lstQlog.Items.Clear()
-            Dim strQlog As String = strRcrSpot.Replace("racer.exe", "qlog.txt")
+            Dim strQlog As String = Replace(strRcrSpot, "racer.exe", "qlog.txt", Compare:=CompareMethod.Text)
 
             If File.Exists(strQlog) Then
-                Dim strbadEntries = File.ReadAllLines(strRcrSpot.Replace("racer.exe", "qlog.txt"))
+                Dim strbadEntries = File.ReadAllLines(strQlog)
 
                 For i As Integer = 0 To strbadEntries.Length - 1
                     If strbadEntries(i).Contains("(FATAL)") Then
