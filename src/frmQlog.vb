@@ -3,7 +3,7 @@ Imports System.IO
 Public Class frmQlog
     ''' <summary>
     ''' Full path of racer.exe, set by the caller before any menu item is clicked; every handler
-    ''' calls Replace on it, so leaving it Nothing throws.
+    ''' takes the log's path from it, and finds no log when it is left Nothing.
     ''' </summary>
     Public strRcrSpot As String
     Private Sub frmQlog_Load(sender As Object, e As EventArgs) Handles Me.Load
