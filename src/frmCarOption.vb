@@ -87,29 +87,11 @@ Public Class frmCarOption
 
     Private Sub LoadPaintList()
 
-        Dim strTestString As String = Nothing
-
         For Each strDir As String In strPaintAry
-
-            Dim strVariantFile As String = strDir & "\variant.ini"
-            ' Without variant.ini, or without a name= line in it, the label is the ini path
-            ' relative to the car folder, such as \raven_variants\Red\variant.ini.
-            strTestString = strVariantFile.Replace(strCarLoc, "")
-
-            If File.Exists(strVariantFile) Then
-                Dim reader As StreamReader = File.OpenText(strVariantFile)
-                While reader.Peek <> -1
-                    ' The line that holds name=, minus "name=", is the label, with or without
-                    ' the brackets around it.
-                    Dim strLine As String = reader.ReadLine.Trim
-                    If strLine.Contains("name=") Then strTestString = strLine.Replace("name=", "")
-                End While
-                reader.Close()
-            End If
 
             ' One item is added per folder in order, so a combo index is also the index into
             ' strPaintAry.
-            cboPaint.Items.Add(strTestString)
+            cboPaint.Items.Add(ReadOptionFile(strDir))
 
         Next
 
@@ -123,13 +105,16 @@ Public Class frmCarOption
         If File.Exists(strVariantFile) Then
             Dim reader As StreamReader = File.OpenText(strVariantFile)
             While reader.Peek <> -1
+                ' The line that holds name=, minus "name=", is the label, with or without
+                ' the brackets around it.
                 Dim strLine As String = reader.ReadLine.Trim
                 If strLine.Contains("name=") Then strVarName = strLine.Replace("name=", "")
             End While
             reader.Close()
         End If
 
-        ' Without variant.ini or a name= line, the label is the ini path, as for the paints.
+        ' Without variant.ini, or without a name= line in it, the label is the ini path
+        ' relative to the car folder, such as \raven_variants\Red\variant.ini.
         Return strVarName
 
     End Function
