@@ -8,18 +8,18 @@ Public Class frmRaven
     ''' <param name="e">Runs as a button click event. In this case Click</param>
     ''' <remarks>This also starts racer via.exe by the end.</remarks>
     Private Sub btnStrtRcr_Click(sender As System.Object, e As System.EventArgs) Handles btnStrtRcr.Click
-        Dim Process As New Process()
+        Dim oRacerProcess As New Process()
         ' Runs before the process starts so racer.ini already holds the new pair. It returns False,
         ' and Racer is not started, when nothing is chosen or racer.ini could not be written.
         If Not SendCarAndTrackToRacer() Then Exit Sub
-        Process.StartInfo.UseShellExecute = False
-        Process.StartInfo.FileName = strRacerSpot
+        oRacerProcess.StartInfo.UseShellExecute = False
+        oRacerProcess.StartInfo.FileName = strRacerSpot
         ' Removing "racer.exe" leaves the install folder with its trailing backslash, e.g.
         ' C:\Racer\racer.exe gives C:\Racer\. As working directory it makes relative paths inside
         ' Racer resolve there.
-        Process.StartInfo.Arguments = strRacerSpot.Replace("racer.exe", "")
-        Process.StartInfo.WorkingDirectory = strRacerSpot.Replace("racer.exe", "")
-        Process.Start()
+        oRacerProcess.StartInfo.Arguments = strRacerSpot.Replace("racer.exe", "")
+        oRacerProcess.StartInfo.WorkingDirectory = strRacerSpot.Replace("racer.exe", "")
+        oRacerProcess.Start()
 
 
     End Sub
@@ -28,8 +28,8 @@ Public Class frmRaven
         '///THIS CODE WRITE TO RACER.INI TO LOAD IN THE CORRECT CAR(automatically
         Dim car_Send As Boolean = False
         Dim track_Send As Boolean = False
-        Dim strcopydestination As String = ""
-        Dim strTrackcopydestination = ""
+        Dim strCarFolderName As String = ""
+        Dim strTrackFolderName = ""
 
         ' e.g. C:\Racer\racer.exe becomes C:\Racer\racer.ini. ReadAllLines is outside the Try, so
         ' a missing ini throws to the caller.
@@ -38,8 +38,8 @@ Public Class frmRaven
 
         Try
             'gives car and track their values
-            strcopydestination = Path.GetFileName(strAryCarList(cboCarChoice.SelectedIndex))
-            strTrackcopydestination = Path.GetFileName(strAryTrkList(cboTrackChoice.SelectedIndex))
+            strCarFolderName = Path.GetFileName(strAryCarList(cboCarChoice.SelectedIndex))
+            strTrackFolderName = Path.GetFileName(strAryTrkList(cboTrackChoice.SelectedIndex))
         Catch ex As Exception
             MessageBox.Show("You didn't selected something!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
@@ -52,10 +52,10 @@ Public Class frmRaven
                 If strRacerIniContents(i).Contains("car=") Then
                     ' The whole line is replaced by a two-space indent plus the name, so anything
                     ' else on that line is dropped.
-                    strRacerIniContents(i) = "  car=" & strcopydestination
+                    strRacerIniContents(i) = "  car=" & strCarFolderName
                     car_Send = True
                 ElseIf strRacerIniContents(i).Contains("track=") Then
-                    strRacerIniContents(i) = "  track=" & strTrackcopydestination
+                    strRacerIniContents(i) = "  track=" & strTrackFolderName
                     track_Send = True
                 Else
 
@@ -77,10 +77,10 @@ Public Class frmRaven
 
     Private Sub ViewLocationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ViewLocationToolStripMenuItem.Click
         '//Simple program opens racer's location
-        Dim strFolderTest As String = Path.GetDirectoryName(Me.strRacerSpot)
+        Dim strRacerFolder As String = Path.GetDirectoryName(Me.strRacerSpot)
         Try
             ' Process.Start on a folder path opens it in Explorer through the shell.
-            Process.Start(strFolderTest)
+            Process.Start(strRacerFolder)
         Catch ex As Exception
             MessageBox.Show("No Racer Location Found!", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
@@ -90,9 +90,9 @@ Public Class frmRaven
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        Dim strExitConfirm As DialogResult
-        strExitConfirm = MessageBox.Show("Are you sure you want to exit?", "Exit Raven?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If strExitConfirm = Windows.Forms.DialogResult.Yes Then
+        Dim resExitConfirm As DialogResult
+        resExitConfirm = MessageBox.Show("Are you sure you want to exit?", "Exit Raven?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        If resExitConfirm = Windows.Forms.DialogResult.Yes Then
             ' Saves the path before closing so the next start finds it in RavenSettings.dat.
             SaveSettingsToolStripMenuItem.PerformClick()
             Me.Close()
@@ -113,8 +113,7 @@ Public Class frmRaven
                 ' kept. The Finally closes it in every case. Only the first selected name is used.
                 fileStream1 = dlgRacerExe.OpenFile()
                 If fileStream1 IsNot Nothing Then
-                    strRacerSpot = dlgRacerExe.FileNames(0
-                                                         )
+                    strRacerSpot = dlgRacerExe.FileNames(0)
                 End If
             Catch ex As Exception
                 MessageBox.Show("Cannot read file from disk. Original error: " & ex.Message)
@@ -132,9 +131,9 @@ Public Class frmRaven
         'This isn't in 1.01 because of a bug that doesn't allow your first ini to register correctly.
         ' File Check 01
         If Not File.Exists("RavenSettings.dat") Then
-            Dim strRavDatExistFail As DialogResult
-            strRavDatExistFail = MessageBox.Show("First Run, or missing File. Please select your Racer location", "Press ok to continue", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
-            If strRavDatExistFail = Windows.Forms.DialogResult.OK Then
+            Dim resRavDatExistFail As DialogResult
+            resRavDatExistFail = MessageBox.Show("First Run, or missing File. Please select your Racer location", "Press ok to continue", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
+            If resRavDatExistFail = Windows.Forms.DialogResult.OK Then
                 ' PerformClick runs the handler synchronously, so the location is set before the
                 ' save below runs.
                 SetLocationToolStripMenuItem.PerformClick()
@@ -155,15 +154,15 @@ Public Class frmRaven
                 Dim oStreamReader As StreamReader = System.IO.File.OpenText("RavenSettings.dat")
                 ' ReadLine returns Nothing on an empty file. The Trim below then throws, and the
                 ' Catch asks for the location again.
-                Dim str_racerIni As String = oStreamReader.ReadLine()
+                Dim strSettingsLine As String = oStreamReader.ReadLine()
                 oStreamReader.Close()
-                Dim strString As String
+                Dim strSavedPath As String
 
-                strString = str_racerIni.Trim
+                strSavedPath = strSettingsLine.Trim
                 ' Comparing a String to Nothing with = treats Nothing as "", so a blank first line
                 ' leaves strRacerSpot unchanged.
-                If Not strString = Nothing Then
-                    strRacerSpot = strString.Trim
+                If Not strSavedPath = Nothing Then
+                    strRacerSpot = strSavedPath.Trim
                 End If
             Catch ex As Exception
                 MessageBox.Show("Nothing in file, please select your Racer location", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -183,7 +182,6 @@ Public Class frmRaven
         btnOptions.Enabled = False
         'this basically checks the ini file for the menu and sets the menu value accordingly
         Dim strRacerIniLines() As String = System.IO.File.ReadAllLines(strRacerSpot.Replace(".exe", ".ini"))
-        Dim blnV_ON_line As Boolean = False
         Try
 
             For i As Integer = 0 To strRacerIniLines.Length - 1
@@ -267,8 +265,8 @@ Public Class frmRaven
         Dim strCarPath As String = (strAryCarList(cboCarChoice.SelectedIndex))
         strCarPath += "\raven_variants"
         Try
-            Dim strCarDir As String() = Directory.GetFiles((strAryCarList(cboCarChoice.SelectedIndex)))
-            For Each strFile As String In strCarDir
+            Dim astrCarFiles As String() = Directory.GetFiles((strAryCarList(cboCarChoice.SelectedIndex)))
+            For Each strFile As String In astrCarFiles
                 'looks for an option program in the car directory
                 If strFile.Contains(".jar") Then
                     btnOptions.Enabled = True
@@ -319,19 +317,19 @@ Public Class frmRaven
         ' OptionChecker runs again so strOptionPrg matches the currently selected car.
         If OptionChecker() = True Then
             If strOptionPrg.Contains(".jar") Then
-                Dim process As New ProcessStartInfo
-                process.FileName = "java"
-                process.Arguments = "-jar """ & strOptionPrg & """"
-                process.WindowStyle = ProcessWindowStyle.Normal
-                Diagnostics.Process.Start(process)
+                Dim oJavaStartInfo As New ProcessStartInfo
+                oJavaStartInfo.FileName = "java"
+                oJavaStartInfo.Arguments = "-jar """ & strOptionPrg & """"
+                oJavaStartInfo.WindowStyle = ProcessWindowStyle.Normal
+                Diagnostics.Process.Start(oJavaStartInfo)
             ElseIf strOptionPrg.Contains(".bat") Then
                 Diagnostics.Process.Start(strOptionPrg)
             ElseIf strOptionPrg.Contains(".exe") Then
                 Diagnostics.Process.Start(strOptionPrg)
             Else
-                Dim childNOMAD As New frmCarOption
-                childNOMAD.strCarLoc = strAryCarList(cboCarChoice.SelectedIndex)
-                childNOMAD.ShowDialog()
+                Dim frmNewCarOption As New frmCarOption
+                frmNewCarOption.strCarLoc = strAryCarList(cboCarChoice.SelectedIndex)
+                frmNewCarOption.ShowDialog()
             End If
 
         End If
@@ -351,19 +349,19 @@ Public Class frmRaven
             Dim strCarFolder = (strAryCarList(cboCarChoice.SelectedIndex))
             Process.Start(strCarFolder)
         Else
-            Dim strRavLocate = strRacerSpot.Replace("racer.exe", "data\cars")
-            Process.Start(strRavLocate)
+            Dim strCarsFolder = strRacerSpot.Replace("racer.exe", "data\cars")
+            Process.Start(strCarsFolder)
         End If
     End Sub
     Private Sub btnOpenTrk_Click(sender As System.Object, e As System.EventArgs) Handles btnOpenTrk.Click
-        Dim intCarindex = cboTrackChoice.SelectedIndex
+        Dim intTrackIndex = cboTrackChoice.SelectedIndex
 
-        If Not intCarindex = -1 Then
-            Dim strCarFolder = (strAryTrkList(cboTrackChoice.SelectedIndex))
-            Process.Start(strCarFolder)
+        If Not intTrackIndex = -1 Then
+            Dim strTrackFolder = (strAryTrkList(cboTrackChoice.SelectedIndex))
+            Process.Start(strTrackFolder)
         Else
-            Dim strRavLocate = strRacerSpot.Replace("racer.exe", "data\tracks")
-            Process.Start(strRavLocate)
+            Dim strTracksFolder = strRacerSpot.Replace("racer.exe", "data\tracks")
+            Process.Start(strTracksFolder)
         End If
     End Sub
 
@@ -371,7 +369,6 @@ Public Class frmRaven
     Private Sub LoadVehicleList()
         'this code is similar to LoadTrackList
         Dim strFilePath As String
-        Dim strCarInfo As String
         Dim strCarLocation As String = strRacerSpot.Replace("racer.exe", "data\cars\")
         'Populates the string above. the following line changes the string to an array of folders
         Dim astrCarFolders() As String = Directory.GetDirectories(strCarLocation)
@@ -427,7 +424,6 @@ Public Class frmRaven
     Private Sub LoadTrackList()
         'this code is similar to LoadVehicleList
         Dim strFilePath As String
-        Dim strTrackInfo As String
         Dim strTrackLocation As String = strRacerSpot.Replace("racer.exe", "data\tracks\")
         Dim astrTrackFolders() As String = Directory.GetDirectories(strTrackLocation)
         cboTrackChoice.Items.Clear()
@@ -443,9 +439,9 @@ Public Class frmRaven
             End If
         Next
     End Sub
-    Private Function LoadTrackFile(strCarLoc As String) As Boolean
+    Private Function LoadTrackFile(strTrackLoc As String) As Boolean
 
-        Dim strTrackInfo As String = strCarLoc + "\track.ini"
+        Dim strTrackInfo As String = strTrackLoc + "\track.ini"
         If File.Exists(strTrackInfo) = True Then
             Dim strTrackinfoReader As StreamReader = File.OpenText(strTrackInfo)
             Dim strInfo As String
@@ -538,39 +534,39 @@ Public Class frmRaven
     ''' in step only because Load set the box from the file.
     ''' </summary>
     Private Sub chkMenuDisplay_Click(sender As System.Object, e As System.EventArgs) Handles chkMenuDisplay.Click
-        Dim strValue As String = strRacerSpot.Replace("exe", "ini")
-        Dim strTestText() As String = System.IO.File.ReadAllLines(strValue)
-        Dim blnV_ON_line As Boolean = False
+        Dim strRacerIni As String = strRacerSpot.Replace("exe", "ini")
+        Dim strRacerIniLines() As String = System.IO.File.ReadAllLines(strRacerIni)
+        Dim blnMenuLineFound As Boolean = False
         Try
-            For i As Integer = 0 To strTestText.Length - 1
-                If strTestText(i).Contains("menu=") Then
-                    If strTestText(i).Contains("menu=1") Then
+            For i As Integer = 0 To strRacerIniLines.Length - 1
+                If strRacerIniLines(i).Contains("menu=") Then
+                    If strRacerIniLines(i).Contains("menu=1") Then
                         ' Replace swaps every 1 on the line, not just the value, e.g. "menu=1 ;1"
                         ' becomes "menu=0 ;0".
-                        strTestText(i) = strTestText(i).Replace("1", "0")
+                        strRacerIniLines(i) = strRacerIniLines(i).Replace("1", "0")
 
-                        If strTestText(i).Contains("menu=0") Then
-                            blnV_ON_line = True
+                        If strRacerIniLines(i).Contains("menu=0") Then
+                            blnMenuLineFound = True
                         Else
                             MessageBox.Show("ERROR: String was not changed, please contact admin for assitance")
-                            blnV_ON_line = True
+                            blnMenuLineFound = True
                         End If
-                    ElseIf strTestText(i).Contains("menu=0") Then
-                        strTestText(i) = strTestText(i).Replace("0", "1")
-                        If strTestText(i).Contains("menu=1") Then
-                            blnV_ON_line = True
+                    ElseIf strRacerIniLines(i).Contains("menu=0") Then
+                        strRacerIniLines(i) = strRacerIniLines(i).Replace("0", "1")
+                        If strRacerIniLines(i).Contains("menu=1") Then
+                            blnMenuLineFound = True
                         Else
                             MessageBox.Show("ERROR: String was not changed, please contact admin for assitance")
-                            blnV_ON_line = True
+                            blnMenuLineFound = True
                             End
                         End If
                     End If
                 End If
-                If blnV_ON_line = True Then
+                If blnMenuLineFound = True Then
                     i = 3000
                 End If
             Next
-            System.IO.File.WriteAllLines(strValue, strTestText)
+            System.IO.File.WriteAllLines(strRacerIni, strRacerIniLines)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
