@@ -97,9 +97,9 @@ Public Class frmCarOption
 
     End Sub
 
-    Private Function ReadOptionFile(strFilePath As String) As String
+    Private Function ReadOptionFile(strDirectory As String) As String
 
-        Dim strVariantFile As String = strFilePath & "\variant.ini"
+        Dim strVariantFile As String = strDirectory & "\variant.ini"
         Dim strVarName As String = strVariantFile.Replace(strCarLoc, "")
 
         If File.Exists(strVariantFile) Then
@@ -121,12 +121,12 @@ Public Class frmCarOption
 
     Private Sub frmCarOption_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim strVariant, strEngine, strOverride, strOther As String
+        Dim strVariant, strEngine, strOverride, strMisc As String
 
         strVariant = strCarLoc & "\raven_variants"
         strEngine = strCarLoc & "\Engine_variants"
         strOverride = strCarLoc & "\Other_variants"
-        strOther = strCarLoc & "\Misc_variants"
+        strMisc = strCarLoc & "\Misc_variants"
 
         'Load the paints
         If Directory.Exists(strVariant) Then
@@ -161,8 +161,8 @@ Public Class frmCarOption
                 lstOtherOptions.Items.Add(ReadOptionFile(strDir))
             Next
         Else
-            If Directory.Exists(strOther) Then
-                strOtherAry = Directory.GetDirectories(strOther)
+            If Directory.Exists(strMisc) Then
+                strOtherAry = Directory.GetDirectories(strMisc)
                 For Each strDir As String In strOtherAry
                     lstOtherOptions.Items.Add(ReadOptionFile(strDir))
                 Next
