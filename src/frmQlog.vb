@@ -44,13 +44,13 @@ Public Class frmQlog
 
             ' A missing log just leaves the list empty, with no message as Open gives.
             If File.Exists(strQlog) Then
-                Dim strbadEntries = File.ReadAllLines(strQlog)
+                Dim strQlogLines = File.ReadAllLines(strQlog)
 
-                For i As Integer = 0 To strbadEntries.Length - 1
+                For i As Integer = 0 To strQlogLines.Length - 1
                     ' Level tags are padded to five characters, so the space is part of the match,
                     ' as in (WARN ) beside (FATAL); matching is case-sensitive.
-                    If strbadEntries(i).Contains("(INFO )") Then
-                        lstQlog.Items.Add(strbadEntries(i))
+                    If strQlogLines(i).Contains("(INFO )") Then
+                        lstQlog.Items.Add(strQlogLines(i))
                     End If
                 Next
             End If
@@ -65,11 +65,11 @@ Public Class frmQlog
             Dim strQlog As String = Replace(strRcrSpot, "racer.exe", "qlog.txt", Compare:=CompareMethod.Text)
 
             If File.Exists(strQlog) Then
-                Dim strbadEntries = File.ReadAllLines(strQlog)
+                Dim strQlogLines = File.ReadAllLines(strQlog)
 
-                For i As Integer = 0 To strbadEntries.Length - 1
-                    If strbadEntries(i).Contains("(WARN )") Then
-                        lstQlog.Items.Add(strbadEntries(i))
+                For i As Integer = 0 To strQlogLines.Length - 1
+                    If strQlogLines(i).Contains("(WARN )") Then
+                        lstQlog.Items.Add(strQlogLines(i))
                     End If
                 Next
             End If
@@ -84,11 +84,11 @@ Public Class frmQlog
             Dim strQlog As String = Replace(strRcrSpot, "racer.exe", "qlog.txt", Compare:=CompareMethod.Text)
 
             If File.Exists(strQlog) Then
-                Dim strbadEntries = File.ReadAllLines(strQlog)
+                Dim strQlogLines = File.ReadAllLines(strQlog)
 
-                For i As Integer = 0 To strbadEntries.Length - 1
-                    If strbadEntries(i).Contains("(FATAL)") Then
-                        lstQlog.Items.Add(strbadEntries(i))
+                For i As Integer = 0 To strQlogLines.Length - 1
+                    If strQlogLines(i).Contains("(FATAL)") Then
+                        lstQlog.Items.Add(strQlogLines(i))
                     End If
                 Next
             End If
