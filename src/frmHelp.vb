@@ -55,7 +55,7 @@ Public Class frmHelp
     End Sub
 
     Private Sub btnListHelp_Click(sender As Object, e As EventArgs) Handles btnListHelp.Click
-        ' Nine slots are declared, but the loop at 177 adds only indexes 0 through 7.
+        ' Nine slots are declared, but the loop below adds only indexes 0 through 7.
         Dim arrstrHelpListing(0 To 8) As String
 
         lstbxHelp.Items.Clear()
@@ -76,7 +76,7 @@ Public Class frmHelp
 
     Private Sub btnQlogHelp_Click(sender As Object, e As EventArgs) Handles btnQlogHelp.Click
         ' All 13 slots are filled and shown. A new line needs this upper bound and the loop bound
-        ' at 200 raised together, or the assignment throws IndexOutOfRangeException.
+        ' below raised together, or the assignment throws IndexOutOfRangeException.
         Dim arrstrHelpQlog(0 To 12) As String
         lstbxHelp.Items.Clear()
 
@@ -102,7 +102,7 @@ Public Class frmHelp
     End Sub
 
     Private Sub btnDevLog_Click(sender As Object, e As EventArgs) Handles btnDevLog.Click
-        ' Nineteen slots are declared, but the loop at 229 adds only indexes 0 through 17.
+        ' Nineteen slots are declared, but the loop below adds only indexes 0 through 17.
         Dim arrstrDevLog(0 To 18) As String
         lstbxHelp.Items.Clear()
 
